@@ -163,14 +163,14 @@ Partial Class Form4
         '
         Me.Label1.Location = New System.Drawing.Point(3, 274)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(100, 13)
+        Me.Label1.Size = New System.Drawing.Size(100, 16)
         Me.Label1.Text = "Сейчас выбран:"
         '
         'Label2
         '
         Me.Label2.Location = New System.Drawing.Point(109, 274)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(128, 13)
+        Me.Label2.Size = New System.Drawing.Size(128, 16)
         Me.Label2.Text = "fire"
         '
         'Button16
