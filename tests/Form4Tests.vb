@@ -1,5 +1,5 @@
 ''' <summary>
-''' The jobs of the sound window, through Form4 as the program shows it.
+''' The jobs of the sound window, through Form4 as the program shows it, and the bitmaps of My.Resources.
 ''' </summary>
 Public Class Form4Tests
 
@@ -50,5 +50,11 @@ Public Class Form4Tests
         form.Button16.PerformClick()
         Assert.True(form.IsDisposed)
         Assert.Equal("Minigun", form.Label2.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ResourcesHoldBulletAndWhiteBitmaps()
+        Assert.IsType(Of Bitmap)(My.Resources.bullet)
+        Assert.IsType(Of Bitmap)(My.Resources.white)
     End Sub
 End Class
